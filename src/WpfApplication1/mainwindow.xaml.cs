@@ -1,0 +1,59 @@
+using System;
+using System.Text.RegularExpressions;
+using System.Windows;
+using System.Windows.Controls;
+
+namespace WpfApplication1
+{
+    /// <summary>
+    /// MainWindow.xaml
+    /// </summary>
+    public partial class MainWindow : Window
+    {
+        private Regex numbers = new Regex("[0-9]");
+
+        public MainWindow()
+        {
+            InitializeComponent();
+            x1.Text = "X₁";
+            x2.Text = "X₂";
+            y1.Text = "Y₁";
+            y2.Text = "Y₂";
+            VCResult.Visibility = Visibility.Collapsed;
+            VLResult.Visibility = Visibility.Collapsed;
+        }
+
+        private void Calculate_OnClick(object sender, RoutedEventArgs e)
+        {
+            // The constructor takes both X values first, then both Y values, not one point after
+            // the other.
+            var orda = new Vector(short.Parse(x1c.Text), short.Parse(x2c.Text), short.Parse(y1c.Text), short.Parse(y2c.Text));
+            VCResult.Visibility = Visibility.Visible;
+            VCResult.Text = "Координаты: { " + orda.x + "; " + orda.y + " } Длина: " + orda.length;
+        }
+
+        private void CalculateL_OnClick(object sender, RoutedEventArgs e)
+        {
+            var orda = new Vector(short.Parse(coordsx.Text), short.Parse(coordsy.Text));
+            VLResult.Text = "Длина: " + orda.length + " (" + "√" + orda.sqrtOf + ")";
+            VLResult.Visibility = Visibility.Visible;
+        }
+
+        /// <summary>
+        /// Keeps every input box to digits only, so no minus sign or decimal point can be typed.
+        /// </summary>
+        private void AnyBox_OnTextChanged(object sender, TextChangedEventArgs e)
+        {
+            var orda = (TextBox) sender;
+            var match = numbers.Matches(orda.Text);
+            // Each match is one digit character, so the counts are equal only when every character
+            // is a digit. An empty box gives 0 equals 0 and is kept.
+            if (!match.Count.Equals(orda.Text.Length))
+            {
+                // Clearing raises TextChanged again. The empty text then passes the check, so the
+                // handler stops there.
+                orda.Text = "";
+            }
+        }
+    }
+}
