@@ -225,65 +225,65 @@ Friend Class frmMain
 
     ''' <summary>
     ''' Buttons 1 to 10 copy memory slots 1 to 10 to the clipboard. Buttons 11 to 20 store the
-    ''' clipboard text in the same slots.
+    ''' clipboard text in the same slots. A slot that stored an empty clipboard empties it again.
     ''' </summary>
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
 
-        Clipboard.SetText(strVector(1))
+        If strVector(1) = "" Then Clipboard.Clear() Else Clipboard.SetText(strVector(1))
 
     End Sub
 
     Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
 
-        Clipboard.SetText(strVector(2))
+        If strVector(2) = "" Then Clipboard.Clear() Else Clipboard.SetText(strVector(2))
 
     End Sub
 
     Private Sub Button3_Click(sender As System.Object, e As System.EventArgs) Handles Button3.Click
 
-        Clipboard.SetText(strVector(3))
+        If strVector(3) = "" Then Clipboard.Clear() Else Clipboard.SetText(strVector(3))
 
     End Sub
 
     Private Sub Button4_Click(sender As System.Object, e As System.EventArgs) Handles Button4.Click
 
-        Clipboard.SetText(strVector(4))
+        If strVector(4) = "" Then Clipboard.Clear() Else Clipboard.SetText(strVector(4))
 
     End Sub
 
     Private Sub Button5_Click(sender As System.Object, e As System.EventArgs) Handles Button5.Click
 
-        Clipboard.SetText(strVector(5))
+        If strVector(5) = "" Then Clipboard.Clear() Else Clipboard.SetText(strVector(5))
 
     End Sub
 
     Private Sub Button6_Click(sender As System.Object, e As System.EventArgs) Handles Button6.Click
 
-        Clipboard.SetText(strVector(6))
+        If strVector(6) = "" Then Clipboard.Clear() Else Clipboard.SetText(strVector(6))
 
     End Sub
 
     Private Sub Button7_Click(sender As System.Object, e As System.EventArgs) Handles Button7.Click
 
-        Clipboard.SetText(strVector(7))
+        If strVector(7) = "" Then Clipboard.Clear() Else Clipboard.SetText(strVector(7))
 
     End Sub
 
     Private Sub Button8_Click(sender As System.Object, e As System.EventArgs) Handles Button8.Click
 
-        Clipboard.SetText(strVector(8))
+        If strVector(8) = "" Then Clipboard.Clear() Else Clipboard.SetText(strVector(8))
 
     End Sub
 
     Private Sub Button9_Click(sender As System.Object, e As System.EventArgs) Handles Button9.Click
 
-        Clipboard.SetText(strVector(9))
+        If strVector(9) = "" Then Clipboard.Clear() Else Clipboard.SetText(strVector(9))
 
     End Sub
 
     Private Sub Button10_Click(sender As System.Object, e As System.EventArgs) Handles Button10.Click
 
-        Clipboard.SetText(strVector(10))
+        If strVector(10) = "" Then Clipboard.Clear() Else Clipboard.SetText(strVector(10))
 
     End Sub
 

@@ -99,6 +99,11 @@ Public Class frmMainTests
         Assert.Equal("a, b", Clipboard.GetText())
         frm.Button4.PerformClick()
         Assert.Equal("0,0,0", Clipboard.GetText())
+        Clipboard.Clear()
+        frm.Button15.PerformClick()
+        Clipboard.SetText("other")
+        frm.Button5.PerformClick()
+        Assert.False(Clipboard.ContainsText())
     End Sub
 
     <Fact>
