@@ -25,16 +25,27 @@ namespace WpfApplication1
 
         private void Calculate_OnClick(object sender, RoutedEventArgs e)
         {
+            // A box that is empty or holds a number beyond the short range gives no result.
+            if (!short.TryParse(x1c.Text, out var sx1) || !short.TryParse(x2c.Text, out var sx2) || !short.TryParse(y1c.Text, out var sy1) || !short.TryParse(y2c.Text, out var sy2))
+            {
+                VCResult.Visibility = Visibility.Collapsed;
+                return;
+            }
             // The constructor takes both X values first, then both Y values, not one point after
             // the other.
-            var orda = new Vector(short.Parse(x1c.Text), short.Parse(x2c.Text), short.Parse(y1c.Text), short.Parse(y2c.Text));
+            var orda = new Vector(sx1, sx2, sy1, sy2);
             VCResult.Visibility = Visibility.Visible;
             VCResult.Text = "Координаты: { " + orda.x + "; " + orda.y + " } Длина: " + orda.length;
         }
 
         private void CalculateL_OnClick(object sender, RoutedEventArgs e)
         {
-            var orda = new Vector(short.Parse(coordsx.Text), short.Parse(coordsy.Text));
+            if (!short.TryParse(coordsx.Text, out var sx) || !short.TryParse(coordsy.Text, out var sy))
+            {
+                VLResult.Visibility = Visibility.Collapsed;
+                return;
+            }
+            var orda = new Vector(sx, sy);
             VLResult.Text = "Длина: " + orda.length + " (" + "√" + orda.sqrtOf + ")";
             VLResult.Visibility = Visibility.Visible;
         }
