@@ -33,9 +33,9 @@ namespace WpfApplication1
             }
             // The constructor takes both X values first, then both Y values, not one point after
             // the other.
-            var orda = new Vector(sx1, sx2, sy1, sy2);
+            var vector = new Vector(sx1, sx2, sy1, sy2);
             VCResult.Visibility = Visibility.Visible;
-            VCResult.Text = "Координаты: { " + orda.x + "; " + orda.y + " } Длина: " + orda.length;
+            VCResult.Text = "Координаты: { " + vector.x + "; " + vector.y + " } Длина: " + vector.length;
         }
 
         private void CalculateL_OnClick(object sender, RoutedEventArgs e)
@@ -45,8 +45,8 @@ namespace WpfApplication1
                 VLResult.Visibility = Visibility.Collapsed;
                 return;
             }
-            var orda = new Vector(sx, sy);
-            VLResult.Text = "Длина: " + orda.length + " (" + "√" + orda.sqrtOf + ")";
+            var vector = new Vector(sx, sy);
+            VLResult.Text = "Длина: " + vector.length + " (" + "√" + vector.sqrtOf + ")";
             VLResult.Visibility = Visibility.Visible;
         }
 
@@ -55,15 +55,15 @@ namespace WpfApplication1
         /// </summary>
         private void AnyBox_OnTextChanged(object sender, TextChangedEventArgs e)
         {
-            var orda = (TextBox) sender;
-            var match = numbers.Matches(orda.Text);
+            var box = (TextBox) sender;
+            var matches = numbers.Matches(box.Text);
             // Each match is one digit character, so the counts are equal only when every character
             // is a digit. An empty box gives 0 equals 0 and is kept.
-            if (!match.Count.Equals(orda.Text.Length))
+            if (!matches.Count.Equals(box.Text.Length))
             {
                 // Clearing raises TextChanged again. The empty text then passes the check, so the
                 // handler stops there.
-                orda.Text = "";
+                box.Text = "";
             }
         }
     }

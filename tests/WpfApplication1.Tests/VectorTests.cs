@@ -7,19 +7,19 @@ namespace WpfApplication1.Tests
         [Fact]
         public void TwoPoints_TakeBothXThenBothY()
         {
-            var orda = new Vector(1, 4, 2, 6);
-            Assert.Equal(3, orda.x);
-            Assert.Equal(4, orda.y);
-            Assert.Equal(25, orda.sqrtOf);
-            Assert.Equal(5, orda.length);
+            var vector = new Vector(1, 4, 2, 6);
+            Assert.Equal(3, vector.x);
+            Assert.Equal(4, vector.y);
+            Assert.Equal(25, vector.sqrtOf);
+            Assert.Equal(5, vector.length);
         }
 
         [Fact]
         public void Coordinates_GiveLengthAndSquare()
         {
-            var orda = new Vector(3, 4);
-            Assert.Equal(25, orda.sqrtOf);
-            Assert.Equal(5, orda.length);
+            var vector = new Vector(3, 4);
+            Assert.Equal(25, vector.sqrtOf);
+            Assert.Equal(5, vector.length);
         }
     }
 }
